@@ -168,7 +168,7 @@ Public Class WeBrowse_f
         Try
             VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES = """Lancer un processus""" + Environment.NewLine + " situé à l'emplacement suivant : " + "WeBrowse.button10_Click à la ligne " & 0
             Try
-                System.Diagnostics.Process.Start("" + Application.StartupPath + "\NavigoExpress.exe")
+                System.Diagnostics.Process.Start(System.IO.Path.Combine(Application.StartupPath, "NavigoExpress.exe"))
             Catch ex As Exception
                 MessageBox.Show("Une erreur c'est produite au niveau de l'action " + VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES + Environment.NewLine + Environment.NewLine + ex.Message, "NavigoExpress", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
