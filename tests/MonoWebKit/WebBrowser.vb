@@ -1,6 +1,6 @@
 ' Recording browser engine for the tests: Mono's WebBrowser loads it, as the assembly mono-webkit,
-' when MONO_BROWSER_ENGINE=webkit. It renders nothing; it keeps every URL asked for and a history
-' that Back and Forward move through. Visual Basic cannot declare IWebBrowser's CreateNewWindow
+' when MONO_BROWSER_ENGINE=webkit. It renders nothing; it keeps the URLs asked for as a history
+' that Back and Forward move through, as a browser does. Visual Basic cannot declare IWebBrowser's CreateNewWindow
 ' event (its delegate returns a value), so the engine is a proxy that answers the calls made
 ' through IWebBrowser and INavigation.
 Imports System.Reflection
