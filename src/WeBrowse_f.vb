@@ -149,7 +149,7 @@ Public Class WeBrowse_f
 
             VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES = """Changer l'URL d'un WebBrowser""" + Environment.NewLine + " situé à l'emplacement suivant : " + "WeBrowse.button4_Click à la ligne " & 0
             Try
-                webBrowser1.Navigate("http://www.google.fr/search?aq=f&sourceid=chrome&ie=UTF-8&q=" & searchterm & "")
+                webBrowser1.Navigate("http://www.google.fr/search?aq=f&sourceid=chrome&ie=UTF-8&q=" & Uri.EscapeDataString(searchterm) & "")
             Catch ex As Exception
                 MessageBox.Show("Une erreur c'est produite au niveau de l'action " + VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES + Environment.NewLine + Environment.NewLine + ex.Message, "NavigoExpress", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

@@ -47,6 +47,9 @@ Public Class WeBrowseTests
             f.textBox2.Text = "navigo"
             f.button4.PerformClick()
             Assert.Equal("http://www.google.fr/search?aq=f&sourceid=chrome&ie=UTF-8&q=navigo", Moteur(f.webBrowser1).PageCourante)
+            f.textBox2.Text = "pâtes & riz #1+2"
+            f.button4.PerformClick()
+            Assert.Equal("http://www.google.fr/search?aq=f&sourceid=chrome&ie=UTF-8&q=p%C3%A2tes%20%26%20riz%20%231%2B2", Moteur(f.webBrowser1).PageCourante)
         End Using
     End Sub
 
