@@ -1,4 +1,4 @@
-Public Module VARIABLES_AZERTY_ABCDE_ALPHA_BETA_DELTA_FORMS_SOFTWAREZATOR_VARIABLES
+Public Module VARIABLES_FORMS_SOFTWAREZATOR_VARIABLES
     ''' <summary>
     ''' All three forms are created together when this module is first accessed. A closed form
     ''' stays disposed here until a new instance is assigned through the property setter.
