@@ -76,7 +76,7 @@ Public Class AeroForm1_f
             Try
                 ' If a lookup failed, the field keeps whatever it held before, and VB's & turns
                 ' Nothing into "", so the message still shows with that part empty.
-                MessageBox.Show("Licence gratuite accordée à " & VARIABLES_SOFTWAREZATOR_VARIABLES.userpc & " sur " & VARIABLES_SOFTWAREZATOR_VARIABLES.osvalor & "", "Navigo Express", MessageBoxButtons.OK, MessageBoxIcon.Information).ToString()
+                MessageBox.Show("Licence gratuite accordée à " & VARIABLES_SOFTWAREZATOR_VARIABLES.userpc & " sur " & VARIABLES_SOFTWAREZATOR_VARIABLES.osvalor, "Navigo Express", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Catch Exception As System.Exception
                 MessageBox.Show("Une erreur c'est produite au niveau de l'action " & VARIABLES_SOFTWAREZATOR_VARIABLES.VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES & System.Environment.NewLine & System.Environment.NewLine & Exception.Message, "NavigoExpress", MessageBoxButtons.OK, MessageBoxIcon.Error)

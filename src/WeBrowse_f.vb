@@ -23,7 +23,6 @@ Public Class WeBrowse_f
             End
         End If
         My.Resources.Resources.Culture = System.Globalization.CultureInfo.InvariantCulture
-        My.Resources.Resources.Culture = My.Resources.Resources.Culture
         ' This must run before the first window is created, otherwise it throws. Keep it above the
         ' MessageBox and Application.Run below it.
         Application.SetCompatibleTextRenderingDefault(False)
@@ -76,7 +75,7 @@ Public Class WeBrowse_f
                         ' The path is built from the startup folder, e.g. C:\Apps\Navigo +
                         ' "\hc.htm" gives C:\Apps\Navigo\hc.htm. The file has to ship next to the
                         ' executable.
-                        webBrowser1.Navigate("" + Application.StartupPath + "\hc.htm")
+                        webBrowser1.Navigate(Application.StartupPath + "\hc.htm")
                     Catch ex As Exception
                         MessageBox.Show("Une erreur c'est produite au niveau de l'action " + VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES + Environment.NewLine + Environment.NewLine + ex.Message, "NavigoExpress", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
@@ -92,7 +91,7 @@ Public Class WeBrowse_f
                     VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES = """Changer l'URL d'un WebBrowser""" + Environment.NewLine + " situé à l'emplacement suivant : " + "WeBrowse.WeBrowse_Load à la ligne " & 0
                     Try
                         ' Online start page, also read from the startup folder.
-                        webBrowser1.Navigate("" + Application.StartupPath + "\tabs.htm")
+                        webBrowser1.Navigate(Application.StartupPath + "\tabs.htm")
                     Catch ex As Exception
                         MessageBox.Show("Une erreur c'est produite au niveau de l'action " + VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES + Environment.NewLine + Environment.NewLine + ex.Message, "NavigoExpress", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
@@ -123,8 +122,7 @@ Public Class WeBrowse_f
 
             VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES = """Changer l'URL d'un WebBrowser""" + Environment.NewLine + " situé à l'emplacement suivant : " + "WeBrowse.button3_Click à la ligne " & 0
             Try
-                ' The empty strings on each side leave urlchoisi unchanged.
-                webBrowser1.Navigate("" & urlchoisi & "")
+                webBrowser1.Navigate(CStr(urlchoisi))
             Catch ex As Exception
                 MessageBox.Show("Une erreur c'est produite au niveau de l'action " + VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES + Environment.NewLine + Environment.NewLine + ex.Message, "NavigoExpress", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -149,7 +147,7 @@ Public Class WeBrowse_f
 
             VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES = """Changer l'URL d'un WebBrowser""" + Environment.NewLine + " situé à l'emplacement suivant : " + "WeBrowse.button4_Click à la ligne " & 0
             Try
-                webBrowser1.Navigate("http://www.google.fr/search?aq=f&sourceid=chrome&ie=UTF-8&q=" & Uri.EscapeDataString(searchterm) & "")
+                webBrowser1.Navigate("http://www.google.fr/search?aq=f&sourceid=chrome&ie=UTF-8&q=" & Uri.EscapeDataString(searchterm))
             Catch ex As Exception
                 MessageBox.Show("Une erreur c'est produite au niveau de l'action " + VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES + Environment.NewLine + Environment.NewLine + ex.Message, "NavigoExpress", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -206,9 +204,7 @@ Public Class WeBrowse_f
         Try
             VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES = """Afficher un message""" + Environment.NewLine + " situé à l'emplacement suivant : " + "WeBrowse.fermerNavigoExpressToolStripMenuItem_Click à la ligne " & 0
             Try
-                Dim Systemprompt_VARIABLES As Windows.Forms.DialogResult = MessageBox.Show("Vous avez demandé à Navigo Express de se fermer. Cliquez sur OK pour" & Environment.NewLine & "continuer.", "Navigo Express", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
-                ' The result is read and discarded. With OK as the only button it can only be OK.
-                Systemprompt_VARIABLES.ToString()
+                MessageBox.Show("Vous avez demandé à Navigo Express de se fermer. Cliquez sur OK pour" & Environment.NewLine & "continuer.", "Navigo Express", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
             Catch ex As Exception
                 MessageBox.Show("Une erreur c'est produite au niveau de l'action " + VARIABLES_SOFTWAREZATOR_CURRENT_PLUGIN_VARIABLES + Environment.NewLine + Environment.NewLine + ex.Message, "NavigoExpress", System.Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
