@@ -29,7 +29,7 @@ Public Module VARIABLES_SOFTWAREZATOR_VARIABLES
     ''' fields may hold Nothing. Values are read once at module start and do not follow later
     ''' changes to the environment.
     ''' </summary>
-    Public ALLUSERPROFILE As Object = System.Environment.GetEnvironmentVariable("ALLUSERSPROFILE") 'RETOURNE LE PATH COMPLET DU REPERTOIRE UTILISATEURS
+    Public ALLUSERSPROFILE As Object = System.Environment.GetEnvironmentVariable("ALLUSERSPROFILE") 'RETOURNE LE PATH COMPLET DU REPERTOIRE UTILISATEURS
     Public APPDATA As Object = System.Environment.GetEnvironmentVariable("APPDATA") 'APPDATA RETOURNE LE PATH COMPLET D'ENTRE LES FOLDERS APPLICATION DATA OU BIEN APPDATA
 
     ''' <summary>
